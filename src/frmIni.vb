@@ -47,7 +47,8 @@ Public Class frmIni
             End If
             lblPue.BackColor = Color.Green
             btnLeer.Enabled = True
-            frmFechaHora.Show()
+            BtnCerrarPuerto.Enabled = True
+            CargarTrama()
         Catch ex As Exception
             lblPue.BackColor = Color.Red
             btnLeer.Enabled = False
@@ -55,7 +56,7 @@ Public Class frmIni
 
     End Sub
 
-    Private Sub finalizar()
+    Private Sub finalizar() Handles BtnCerrarPuerto.Click
 
         If SP.IsOpen Then
             SP.Close()
@@ -73,11 +74,7 @@ Public Class frmIni
     Public Sub SendSerialData(ByVal data As String)
 
         Try
-            ' Using disposes SP after this write, so the port must be opened again before the next
-            ' send.
-            Using SP
-                SP.WriteLine(data)
-            End Using
+            SP.WriteLine(data)
         Catch ex As Exception
             MsgBox("error" & vbCrLf & ex.Message)
             sTmp = ""
@@ -132,6 +129,7 @@ Public Class frmIni
 
     Private Sub btnSubirTrama_Click(sender As System.Object, e As System.EventArgs) Handles btnSubirTrama.Click
         ' SubirTrama y actualizarla
+        CargarTrama()
         Dim cEnv As String = "[" & "E" & txtNuevaTrama.Text & "]"
         SP.WriteLine(cEnv & vbCr)
     End Sub
@@ -151,45 +149,35 @@ Public Class frmIni
         Dim ival As Integer = 0
         Dim dLdt As Date = DTFecha.Value
         Dim dltH As Date = DTHora.Value
-        ' If a field's text does not parse, that field is left out and every later field shifts. A
-        ' leading CR LF, as in the default texts, counts as whitespace and still parses.
-        If Integer.TryParse(txtBanderazo.Text, ival) Then
-            cValor = cValor & convertirTexto(ival, 4)
-        End If
-        If Integer.TryParse(txtUnidad.Text, ival) Then
-            cValor = cValor & convertirTexto(ival, 1)
-        End If
-        If Integer.TryParse(txtPulsos.Text, ival) Then
-            cValor = cValor & convertirTexto(ival, 4)
-        End If
+        ' A field whose text does not parse is written as zeros at its width (TryParse leaves 0 in
+        ' ival). A leading CR LF, as in the default texts, counts as whitespace and still parses.
+        Integer.TryParse(txtBanderazo.Text, ival)
+        cValor = cValor & convertirTexto(ival, 4)
+        Integer.TryParse(txtUnidad.Text, ival)
+        cValor = cValor & convertirTexto(ival, 1)
+        Integer.TryParse(txtPulsos.Text, ival)
+        cValor = cValor & convertirTexto(ival, 4)
 
-        If Integer.TryParse(txtMinima.Text, ival) Then
-            cValor = cValor & convertirTexto(ival, 2)
-        End If
-        If Integer.TryParse(txtValUni.Text, ival) Then
-            cValor = cValor & convertirTexto(ival, 3)
-        End If
-        If Integer.TryParse(txtTiempo.Text, ival) Then
-            cValor = cValor & convertirTexto(ival, 2)
-        End If
+        Integer.TryParse(txtMinima.Text, ival)
+        cValor = cValor & convertirTexto(ival, 2)
+        Integer.TryParse(txtValUni.Text, ival)
+        cValor = cValor & convertirTexto(ival, 3)
+        Integer.TryParse(txtTiempo.Text, ival)
+        cValor = cValor & convertirTexto(ival, 2)
 
-        If Integer.TryParse(txtNocturnoFestivo.Text, ival) Then
-            cValor = cValor & convertirTexto(ival, 5)
-        End If
-        If Integer.TryParse(txtAeropuerto.Text, ival) Then
-            cValor = cValor & convertirTexto(ival, 6)
-        End If
-        If Integer.TryParse(txtPuertaPuerta.Text, ival) Then
-            cValor = cValor & convertirTexto(ival, 6)
-        End If
+        Integer.TryParse(txtNocturnoFestivo.Text, ival)
+        cValor = cValor & convertirTexto(ival, 5)
+        Integer.TryParse(txtAeropuerto.Text, ival)
+        cValor = cValor & convertirTexto(ival, 6)
+        Integer.TryParse(txtPuertaPuerta.Text, ival)
+        cValor = cValor & convertirTexto(ival, 6)
 
         ' The date and time come from the two pickers, with the hour in 24-hour form.
         cValor = cValor & dLdt.ToString("yy")
         cValor = cValor & dLdt.ToString("MM")
         cValor = cValor & dLdt.ToString("dd")
-        If Integer.TryParse(txtDIasSemana.Text, ival) Then
-            cValor = cValor & convertirTexto(ival, 2)
-        End If
+        Integer.TryParse(txtDIasSemana.Text, ival)
+        cValor = cValor & convertirTexto(ival, 2)
 
         cValor = cValor & dltH.ToString("HH")
         cValor = cValor & dltH.ToString("mm")
