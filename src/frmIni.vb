@@ -38,8 +38,9 @@ Public Class frmIni
     End Sub
 
     Private Sub abrirPuerto()
-        SP = My.Computer.Ports.OpenSerialPort(cPuerto, 9600, Parity.None)
         Try
+            finalizar()
+            SP = My.Computer.Ports.OpenSerialPort(cPuerto, 9600, Parity.None)
             If (Not SP.IsOpen) Then
                 SP.Open()
                 MessageBox.Show("Puerto serie abierto: " & SP.PortName)
@@ -65,6 +66,9 @@ Public Class frmIni
             lblPue.BackColor = Color.Gray
         End If
         Timer1.Enabled = False
+        btnLeer.Enabled = False
+        btnSubirTrama.Enabled = False
+        btnEnviaFestivos.Enabled = False
     End Sub
     Private Sub ListBox1_SelectedIndexChanged(sender As Object, e As System.EventArgs) Handles ListBox1.SelectedIndexChanged
         cPuerto = ListBox1.SelectedItem.ToString

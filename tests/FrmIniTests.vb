@@ -2,6 +2,8 @@
 ' (stubs/taximetro.sh), reading what the stand-in received from the file named by TAXIMETRO_LOG.
 Imports System.Drawing
 Imports System.IO
+Imports System.IO.Ports
+Imports System.Reflection
 Imports System.Threading
 Imports System.Windows.Forms
 Imports Xunit
@@ -53,11 +55,20 @@ Public Class FrmIniTests
 
     <Fact>
     Public Sub AbrirPuertoHabilitaLosTrabajosYCargaLaTrama()
+        ' With no port chosen the open fails and the label turns red.
+        frm.Show()
+        frm.btnAbrir.PerformClick()
+        Assert.Equal(Color.Red, frm.lblPue.BackColor)
         Abrir()
         Assert.Equal(PUERTO, frm.lblPue.Text)
         Assert.Equal(Color.Green, frm.lblPue.BackColor)
         Assert.True(frm.btnLeer.Enabled AndAlso frm.BtnCerrarPuerto.Enabled AndAlso frm.btnSubirTrama.Enabled)
         Assert.Equal(TRAMA, frm.txtNuevaTrama.Text)
+        ' Opening again closes the port that was open.
+        Dim anterior As SerialPort = GetType(TaximetroInteligente.frmIni).GetField("SP", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(frm)
+        frm.btnAbrir.PerformClick()
+        Assert.False(anterior.IsOpen)
+        Assert.Equal(Color.Green, frm.lblPue.BackColor)
     End Sub
 
     <Fact>
@@ -96,6 +107,8 @@ Public Class FrmIniTests
         Abrir()
         frm.BtnCerrarPuerto.PerformClick()
         Assert.Equal(Color.Gray, frm.lblPue.BackColor)
+        ' Nothing is left to write to the closed port.
+        Assert.False(frm.btnLeer.Enabled OrElse frm.btnSubirTrama.Enabled OrElse frm.btnEnviaFestivos.Enabled)
     End Sub
 
     <Fact>
