@@ -3,7 +3,7 @@ Public Class frmFechaHora
     Public cTrama = ""
     Dim aCiudades As ArrayList
 
-    Private Sub TextBox1_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtFestivos.TextChanged
+    Private Sub txtFestivos_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtFestivos.TextChanged
 
     End Sub
 
@@ -11,7 +11,7 @@ Public Class frmFechaHora
 
     End Sub
 
-    Private Sub DateTimePicker1_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DTFecha.ValueChanged
+    Private Sub DTFecha_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DTFecha.ValueChanged
 
     End Sub
 
@@ -23,7 +23,7 @@ Public Class frmFechaHora
 
     End Sub
 
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSubirTrama.Click
+    Private Sub btnSubirTrama_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSubirTrama.Click
 
 
 

@@ -111,7 +111,7 @@ Public Class frmIni
         End If
     End Sub
 
-    Private Sub Button1_Click_1(sender As System.Object, e As System.EventArgs) Handles btnAbrir.Click
+    Private Sub btnAbrir_Click(sender As System.Object, e As System.EventArgs) Handles btnAbrir.Click
         abrirPuerto()
     End Sub
 
