@@ -151,8 +151,8 @@ Public Class frmIni
     Private Function CargarTrama() As String
         Dim cValor As String = ""
         Dim ival As Integer = 0
-        Dim dLdt As Date = DTFecha.Value
-        Dim dltH As Date = DTHora.Value
+        Dim dFecha As Date = DTFecha.Value
+        Dim dHora As Date = DTHora.Value
         ' A field whose text does not parse is written as zeros at its width (TryParse leaves 0 in
         ' ival). A leading CR LF, as in the default texts, counts as whitespace and still parses.
         Integer.TryParse(txtBanderazo.Text, ival)
@@ -177,15 +177,15 @@ Public Class frmIni
         cValor = cValor & convertirTexto(ival, 6)
 
         ' The date and time come from the two pickers, with the hour in 24-hour form.
-        cValor = cValor & dLdt.ToString("yy")
-        cValor = cValor & dLdt.ToString("MM")
-        cValor = cValor & dLdt.ToString("dd")
+        cValor = cValor & dFecha.ToString("yy")
+        cValor = cValor & dFecha.ToString("MM")
+        cValor = cValor & dFecha.ToString("dd")
         Integer.TryParse(txtDIasSemana.Text, ival)
         cValor = cValor & convertirTexto(ival, 2)
 
-        cValor = cValor & dltH.ToString("HH")
-        cValor = cValor & dltH.ToString("mm")
-        cValor = cValor & dltH.ToString("ss")
+        cValor = cValor & dHora.ToString("HH")
+        cValor = cValor & dHora.ToString("mm")
+        cValor = cValor & dHora.ToString("ss")
         cValor = cValor & "A"
 
         txtNuevaTrama.Text = cValor
