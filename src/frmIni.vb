@@ -32,7 +32,7 @@ Public Class frmIni
         sTmp = ""
         txtDatos.Text = sTmp
         ' WriteLine adds the port's NewLine after the CR.
-        SP.WriteLine("[R]" & vbCr)
+        SP.WriteLine(CARINI & "R" & CARFIN & vbCr)
         Timer1.Enabled = True
 
     End Sub
@@ -121,12 +121,12 @@ Public Class frmIni
     End Sub
 
     Private Sub btnEnviaTrama_Click(sender As System.Object, e As System.EventArgs)
-        Dim cEnv As String = "[" & "E" & txtNuevaTrama.Text & "]"
+        Dim cEnv As String = CARINI & "E" & txtNuevaTrama.Text & CARFIN
         SP.WriteLine(cEnv & vbCr)
     End Sub
 
     Private Sub btnEnviaFestivos_Click(sender As System.Object, e As System.EventArgs) Handles btnEnviaFestivos.Click
-        Dim cEnv As String = "[" & "F" & txtFestivos.Text & "]"
+        Dim cEnv As String = CARINI & "F" & txtFestivos.Text & CARFIN
 
         SP.WriteLine(cEnv & vbCr)
     End Sub
@@ -134,7 +134,7 @@ Public Class frmIni
     Private Sub btnSubirTrama_Click(sender As System.Object, e As System.EventArgs) Handles btnSubirTrama.Click
         ' SubirTrama y actualizarla
         CargarTrama()
-        Dim cEnv As String = "[" & "E" & txtNuevaTrama.Text & "]"
+        Dim cEnv As String = CARINI & "E" & txtNuevaTrama.Text & CARFIN
         SP.WriteLine(cEnv & vbCr)
     End Sub
 
