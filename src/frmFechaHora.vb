@@ -35,11 +35,9 @@ Public Class frmFechaHora
     ''' gives "07".
     ''' </summary>
     Private Function convertirTexto(ByVal iValor As Integer, ByVal nCantidadDeDigitos As Integer) As String
-        Dim cResultado As String
         ' The "D" format never truncates, so (1300, 3) stays "1300", and a negative value keeps
         ' its minus sign ahead of the zeros: (-5, 3) gives "-005".
-        cResultado = iValor.ToString("D" & nCantidadDeDigitos.ToString)
-        Return cResultado
+        Return iValor.ToString("D" & nCantidadDeDigitos.ToString)
     End Function
 
 

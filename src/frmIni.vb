@@ -199,10 +199,8 @@ Public Class frmIni
     End Function
 
     Private Function convertirTexto(ByVal iValor As Integer, ByVal nCantidadDeDigitos As Integer) As String
-        Dim cTmp As String
         ' "D" pads with zeros but never cuts: 5 with 2 digits gives "05", while 12345 with 4 gives
         ' "12345" and makes the frame longer.
-        cTmp = iValor.ToString("D" & nCantidadDeDigitos.ToString)
-        Return cTmp
+        Return iValor.ToString("D" & nCantidadDeDigitos.ToString)
     End Function
 End Class
